@@ -13,12 +13,13 @@ Public Class ControlResourceLoader
 
     ''' <summary>
     ''' Applies the type's embedded resources to the object and to each non-null member field,
-    ''' matched by name. Every exception is swallowed, so a failure partway leaves the object partly
-    ''' localized with no error reported.
+    ''' matched by name. An exception while applying them is passed on to the caller, after the
+    ''' layout suspended here is resumed.
     ''' </summary>
     Public Shared Sub load_resources(ByVal containerControl As Object)
         Try
             If TypeOf containerControl Is Control Then CType(containerControl, Control).SuspendLayout()
+            Dim fields As System.Reflection.FieldInfo() = {}
             Try
 
                 Dim t As Type = containerControl.GetType()
@@ -50,6 +51,7 @@ Public Class ControlResourceLoader
                 Do While rde.MoveNext()
                     resources_ht.Add(rde.Key, rde.Value)
                 Loop
+                resSet.Close()
 
                 ' A resource file with no entries leaves the object unchanged.
                 If resources_ht.Count = 0 Then
@@ -57,7 +59,6 @@ Public Class ControlResourceLoader
                 End If
 
                 'get fields using reflection
-                Dim fields As System.Reflection.FieldInfo()
                 Dim fc As Integer
                 If TypeOf containerControl Is Component Then
 
@@ -266,9 +267,10 @@ Public Class ControlResourceLoader
                 'Apply resources to the container control itself
                 Try
                     ' The container's own entries are keyed with the "$this" prefix. A failure
-                    ' here is ignored, so the nested controls keep what they were given above.
+                    ' here is passed on; the nested controls keep what they were given above.
                     rm.ApplyResources(containerControl, "$this")
                 Catch
+                    Throw
                 End Try
 
                 If resources_ht.ContainsKey("$this.AutoScaleDimensions") Then
@@ -281,8 +283,11 @@ Public Class ControlResourceLoader
                     End If
                 End If
 
-                'this loop will call resumelayout for each control suspended earlier
-                For i = fields.Length - 1 To 0 Step -1
+
+            Finally
+                'this loop will call resumelayout for each control suspended earlier,
+                'also when an exception stops the work above
+                For i As Integer = fields.Length - 1 To 0 Step -1
                     Dim fi As FieldInfo = fields(i)
                     If fi.FieldType.IsClass Then
                         Dim value As Object = fi.GetValue(containerControl)
@@ -304,15 +309,13 @@ Public Class ControlResourceLoader
 
                 Next
 
-
-            Finally
                 ' Runs on the early Returns above too, so the container's SuspendLayout is always
                 ' paired once the inner Try is entered.
                 If TypeOf containerControl Is Control Then CType(containerControl, Control).ResumeLayout(False)
             End Try
 
         Catch
-
+            Throw
         End Try
     End Sub
 
