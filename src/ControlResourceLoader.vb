@@ -26,12 +26,12 @@ Public Class ControlResourceLoader
                 Dim targetMethod As MethodInfo = Nothing
 
                 'Get the resource set for the control item passed in.
-                Dim ri As CultureInfo = Thread.CurrentThread.CurrentCulture
+                Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
                 ' The resource name is built from CurrentCulture, not CurrentUICulture, and only
                 ' the full culture name is tried before the neutral file. For example, type
                 ' "App.Form1" under "de-DE" gives "App.Form1.de-DE.resources", then
                 ' "App.Form1.resources"; "de" alone is never tried.
-                Dim resourceName As String = t.FullName & "." & ri.Name & ".resources"
+                Dim resourceName As String = t.FullName & "." & culture.Name & ".resources"
                 Dim rs As Stream = t.Assembly.GetManifestResourceStream(resourceName)
                 If rs Is Nothing Then
                     rs = t.Assembly.GetManifestResourceStream(t.FullName & ".resources")
