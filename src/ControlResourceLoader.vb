@@ -223,26 +223,26 @@ Public Class ControlResourceLoader
                                         If TypeOf (pValue) Is IList Then
 
                                             ' Loop though the items in the IList type list
-                                            For rcnt As Integer = 0 To CType(pValue, IList).Count - 1
+                                            For itemIndex As Integer = 0 To CType(pValue, IList).Count - 1
 
                                                 ' Now, see if we have an item in the list of 
                                                 ' resources with a key of the variable name 
                                                 ' we are working with .IsContent
-                                                Dim irp As String = name & "." & pd.Name
+                                                Dim itemKey As String = name & "." & pd.Name
 
-                                                If rcnt > 0 Then
-                                                    irp &= rcnt.ToString()
+                                                If itemIndex > 0 Then
+                                                    itemKey &= itemIndex.ToString()
                                                 End If
-                                                If resources_ht.ContainsKey(irp) Then
+                                                If resources_ht.ContainsKey(itemKey) Then
 
                                                     ' We found the item with this key - so reset the 
                                                     ' item in the list with that of the one from the 
                                                     ' resx
-                                                    Dim itm As Object = rm.GetObject(irp)
+                                                    Dim itm As Object = rm.GetObject(itemKey)
                                                     Try
                                                         ' Assignment into a read-only or fixed list fails
                                                         ' here, and that item keeps its current value.
-                                                        CType(pValue, IList).Item(rcnt) = itm
+                                                        CType(pValue, IList).Item(itemIndex) = itm
                                                     Catch
 
                                                     End Try
@@ -250,7 +250,7 @@ Public Class ControlResourceLoader
                                                 End If
 
 
-                                            Next rcnt
+                                            Next itemIndex
                                         End If
 
                                     End If
