@@ -278,7 +278,6 @@ Public Class ControlResourceLoader
                 End If
             End If
 
-
         Finally
             'this loop will call resumelayout for each control suspended earlier,
             'also when an exception stops the work above
